@@ -27,7 +27,7 @@ Public Class Form1
         Me.Close()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles openPDF1.Click
+    Private Sub openPDF1_Click(sender As Object, e As EventArgs) Handles openPDF1.Click
         ' Cancelling the dialog leaves the pane and its label on the previous file.
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             ' The label shows this same path so the user can see which file is in which pane.
@@ -36,7 +36,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles openPDF2.Click
+    Private Sub openPDF2_Click(sender As Object, e As EventArgs) Handles openPDF2.Click
         If OpenFileDialog2.ShowDialog() = DialogResult.OK Then
             AxAcroPDF2.src = OpenFileDialog2.FileName
             FileLabel2.Text = OpenFileDialog2.FileName

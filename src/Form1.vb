@@ -52,10 +52,6 @@ Public Class Form1
     ''' right focus it goes to 99/1, and from a left focus back to 50/50.
     ''' </summary>
     Private Sub Window1LeftToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Window1LeftToolStripMenuItem.Click
-        Dim PDF1 As Control
-        Dim PDF2 As Control
-        PDF1 = AxAcroPDF1
-        PDF2 = AxAcroPDF2
         If TableLayoutPanel1.ColumnStyles(0).Width = 50 Or
             TableLayoutPanel1.ColumnStyles(1).Width > 50 Then
             ' If the right pane is focused, its click handler runs first: it sees 1/99, restores
@@ -79,10 +75,6 @@ Public Class Form1
     ''' Mirrors the left handler with the column indexes swapped.
     ''' </summary>
     Private Sub Window2RightToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Window2RightToolStripMenuItem.Click
-        Dim PDF1 As Control
-        Dim PDF2 As Control
-        PDF1 = AxAcroPDF1
-        PDF2 = AxAcroPDF2
         If TableLayoutPanel1.ColumnStyles(1).Width = 50 Or
             TableLayoutPanel1.ColumnStyles(0).Width > 50 Then
             If TableLayoutPanel1.ColumnStyles(0).Width > 50 Then
